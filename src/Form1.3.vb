@@ -311,7 +311,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtxtDest.KeyDown
         ' Holding Shift repeats KeyDown, so this runs again on each repeat. changekeys sets labels
         ' rather than toggling them, so the repeats leave them unchanged.
         If (e.KeyCode = Keys.ShiftKey) Then
@@ -409,7 +409,7 @@ Partial Public Class Form1
         End Select
 
     End Sub
-    Private Sub TextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtxtDest.KeyUp
         ' KeyUp sets DarkSlategray, so these handlers treat it as the released colour. Each key
         ' set white on KeyDown is reset here by the same Keys case.
         If (e.KeyCode = Keys.ShiftKey) Then

@@ -8,7 +8,8 @@ Partial Public Class Form1
     comma.Click, period.Click, backspace.Click, m.Click, n.Click, _
     b.Click, v.Click, c.Click, x.Click, z.Click, l.Click, k.Click, j.Click, _
     h.Click, g.Click, f.Click, d.Click, s.Click, a.Click, quot.Click, _
-    sc.Click, p.Click, o.Click, i.Click, u.Click, rb.Click, lb.Click, bs.Click, shift.Click
+    sc.Click, p.Click, o.Click, i.Click, u.Click, rb.Click, lb.Click, bs.Click, shift.Click, _
+    q.Click, w.Click, ekey.Click, r.Click, t.Click, y.Click, pipe.Click, space.Click
 
         ' Clicking a key button takes focus, so the editor must get focus back before SendKeys, or
         ' the keystroke would go to the button.
@@ -65,7 +66,8 @@ Partial Public Class Form1
         comma.MouseEnter, period.MouseEnter, bs.MouseEnter, m.MouseEnter, n.MouseEnter, _
         b.MouseEnter, v.MouseEnter, c.MouseEnter, x.MouseEnter, z.MouseEnter, l.MouseEnter, k.MouseEnter, j.MouseEnter, _
         h.MouseEnter, g.MouseEnter, f.MouseEnter, d.MouseEnter, s.MouseEnter, a.MouseEnter, quot.MouseEnter, _
-        sc.MouseEnter, p.MouseEnter, o.MouseEnter, i.MouseEnter, u.MouseEnter, rb.MouseEnter, lb.MouseEnter
+        sc.MouseEnter, p.MouseEnter, o.MouseEnter, i.MouseEnter, u.MouseEnter, rb.MouseEnter, lb.MouseEnter, _
+        q.MouseEnter, w.MouseEnter, ekey.MouseEnter, r.MouseEnter, t.MouseEnter, y.MouseEnter, pipe.MouseEnter
 
         ' This stays Nothing for keys whose Case has no body, so the label then ends in " : ".
         Dim engChar As String

@@ -13,6 +13,12 @@ Public Class StartTests
         Return form
     End Function
 
+    ''' <summary>Raises a control's event as Windows Forms does, through its protected On... method.</summary>
+    Public Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {args})
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub MainWindowHoldsKeysSizesAndFarsiFonts()
         Using form = Start()
