@@ -503,31 +503,31 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
         ' Each style choice replaces the previous one instead of combining with it, so only one
         ' style applies at a time.
         fontstyle = FontStyle.Bold
         Call changefont()
     End Sub
 
-    Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
         fontstyle = FontStyle.Regular
         Call changefont()
     End Sub
 
-    Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
 
         fontstyle = FontStyle.Italic
         Call changefont()
     End Sub
 
-    Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
 
         fontstyle = FontStyle.Strikeout
         Call changefont()
     End Sub
 
-    Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
 
         fontstyle = FontStyle.Underline
         Call changefont()

@@ -100,7 +100,7 @@ Partial Public Class Form1
         System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
     End Sub
 
-    Private Sub MenuItem2_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem2_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         rtxtDest.Copy()
     End Sub
 
@@ -108,7 +108,7 @@ Partial Public Class Form1
     ''' Copy and Cut are enabled only when text is selected. Paste and Clear are enabled only when
     ''' the clipboard holds non-empty text; no text at all gives "" through CStr.
     ''' </summary>
-    Private Sub ContextMenu1_Popup(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ContextMenu1_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
         If rtxtDest.SelectionLength > 0 Then
             MenuItem2.Enabled = True
             MenuItem5.Enabled = True
@@ -116,7 +116,7 @@ Partial Public Class Form1
             MenuItem2.Enabled = False
             MenuItem5.Enabled = False
         End If
-        If CStr(GetDataObject.GetData(DataFormats.StringFormat)) = "" Then
+        If CStr(GetDataObject?.GetData(DataFormats.StringFormat)) = "" Then
             MenuItem3.Enabled = False
             MenuItem4.Enabled = False
         Else
@@ -125,29 +125,29 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         rtxtDest.Paste()
     End Sub
 
-    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
         ' Copying must come first so that the selection reaches the clipboard before it is
         ' removed.
         rtxtDest.Copy()
         rtxtDest.SelectedText = ""
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
         ' An empty string on the clipboard counts as empty in the popup, which disables Paste and
         ' Clear.
         SetDataObject("")
     End Sub
 
-    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
         rtxtDest.SelectionStart = 0
         rtxtDest.SelectionLength = rtxtDest.TextLength
     End Sub
 
-    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         Dim wordpadChar As Char()
         ' AppActivate brings WordPad to the front so that the SendKeys calls below reach it, one
         ' character at a time.
@@ -179,7 +179,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuItem24_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
         Me.Close()
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
         Dim ab As New frmAbout
         ab.ShowDialog()
     End Sub
