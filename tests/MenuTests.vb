@@ -107,19 +107,42 @@ Public Class MenuTests
         Assert.True(form.IsDisposed)
     End Sub
 
+    ''' <summary>Exit on an editor that holds text, its dialogs answered in turn; the save dialog names path.</summary>
+    Private Shared Sub ExitWithText(ByVal path As String, ByVal ParamArray answers As String())
+        Dim form = StartTests.Start()
+        form.rtxtDest.Text = "salam"
+        form.SaveFileDialog1.FileName = path
+        Dim seen = Answer(answers)
+        form.MenuItem24.PerformClick()
+        Assert.Equal(answers.Length, seen.Count)
+        Assert.True(form.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub ExitWithTextAnsweredYesSavesTheRtfFile()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "exit-yes.rtf")
         IO.File.Delete(path)
-        Dim form = StartTests.Start()
-        form.rtxtDest.Text = "salam"
-        form.SaveFileDialog1.FileName = path
-        Dim seen = Answer("Yes", "Save")
-        form.MenuItem24.PerformClick()
-        Assert.Equal(2, seen.Count)
-        Assert.True(form.IsDisposed)
+        ExitWithText(path, "Yes", "Save")
         Assert.StartsWith("{\rtf", IO.File.ReadAllText(path))
         Assert.Contains("salam", IO.File.ReadAllText(path))
+    End Sub
+
+    <Fact>
+    Public Sub ExitWithTextAnsweredNoOrCancelledClosesWithoutSaving()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "exit-cancel.rtf")
+        IO.File.Delete(path)
+        ExitWithText(path, "No")
+        ExitWithText(path, "Yes", "Cancel", "OK")
+        Assert.False(IO.File.Exists(path))
+    End Sub
+
+    <Fact>
+    Public Sub SendToWordPadLeavesTheEditorAsItWas()
+        Using form = StartTests.Start()
+            form.rtxtDest.Text = "salam"
+            form.MenuItem7.PerformClick()
+            Assert.Equal("salam", form.rtxtDest.Text)
+        End Using
     End Sub
 
     <Fact>
