@@ -96,11 +96,11 @@ Partial Public Class Form1
             ' with any listed installed family.
             If ischk1 = 1 And ff.IsStyleAvailable(FontStyle.Underline) = True And ff.IsStyleAvailable(FontStyle.Strikeout) = True And ff.IsStyleAvailable(FontStyle.Italic) = True Then   ' bold, printbold, italic, underline 
 
-                firstLetter = ff.Name.Substring(0, 1)
+                firstLetter = ff.Name.Substring(0, 1).ToUpper
 
 
-                ' Families are split into submenus of four starting letters each, and the last
-                ' submenu takes U to Z.
+                ' Families are split into submenus of four starting letters each, whatever their
+                ' case, and the last submenu takes U to Z and any other first character.
                 If firstLetter = "A" OrElse firstLetter = "B" OrElse firstLetter = "C" OrElse firstLetter = "D" Then
                     menuItemy = MenuItem17
 
@@ -116,6 +116,8 @@ Partial Public Class Form1
                     menuItemy = MenuItem21
 
                 ElseIf firstLetter = "U" OrElse firstLetter = "V" OrElse firstLetter = "W" OrElse firstLetter = "X" OrElse firstLetter = "Y" OrElse firstLetter = "Z" Then
+                    menuItemy = MenuItem22
+                Else
                     menuItemy = MenuItem22
                 End If
 

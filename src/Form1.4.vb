@@ -35,8 +35,8 @@ Partial Public Class Form1
             Else
                 If sState = True Then
                     ' The caption is wrapped in a SendKeys Shift group; for example, a caption "a"
-                    ' becomes "+(a)".
-                    SendKeys.Send("+(" & sender.text & ")")
+                    ' becomes "+(a)", and a brace caption "{" is sent in braces, "+({{})".
+                    SendKeys.Send("+(" & If("+^%~(){}[]".IndexOf(sender.text) >= 0, "{" & sender.text & "}", sender.text) & ")")
                 Else
                     ' SendKeys parses the caption, so + ^ % ~ ( ) { } [ ] in a caption act as key
                     ' syntax and are not typed as literal characters.
@@ -150,27 +150,29 @@ Partial Public Class Form1
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         Dim wordpadChar As Char()
         ' AppActivate brings WordPad to the front so that the SendKeys calls below reach it, one
-        ' character at a time.
+        ' character at a time. A character that SendKeys reads as key syntax is sent in braces,
+        ' so that it is typed as it is.
         If ProcID = 0 Then
             Try
                 ProcID = Shell("C:\Program Files\Windows NT\Accessories\wordpad.exe", AppWinStyle.NormalFocus)
                 AppActivate(ProcID)
                 wordpadChar = CType(rtxtDest.Text, Char())
                 For Count As Integer = 0 To wordpadChar.Length - 1
-                    SendKeys.Send(wordpadChar(Count))
+                    SendKeys.Send(If("+^%~(){}[]".IndexOf(wordpadChar(Count)) >= 0, "{" & wordpadChar(Count) & "}", wordpadChar(Count)))
                 Next Count
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         Else
             Try
                 AppActivate(ProcID)
                 wordpadChar = CType(rtxtDest.Text, Char())
                 For Count As Integer = 0 To wordpadChar.Length - 1
-                    SendKeys.Send(wordpadChar(Count))
+                    SendKeys.Send(If("+^%~(){}[]".IndexOf(wordpadChar(Count)) >= 0, "{" & wordpadChar(Count) & "}", wordpadChar(Count)))
                 Next
             Catch ex As Exception
                 ' If the WordPad process is gone, AppActivate throws. The id is reset and WordPad
-                ' is launched once more; errors in the launch branch are swallowed, so this
+                ' is launched once more; errors in the launch branch are only shown, so this
                 ' recursion stops.
                 ProcID = 0
                 MenuItem7_Click(sender, e) 'recursive - to reopen wordpad.exe

@@ -22,8 +22,8 @@ Public Class KeyboardTests
             Click(form, "shift")
             Assert.Equal(Color.White, form.shift.BackColor)
             Assert.Equal({"ً", "َ", "|", "؟"}, {form.q.Text, form.a.Text, form.pipe.Text, form.bs.Text})
-            Click(form, "r", "q")
-            Assert.Equal("ريالً", form.rtxtDest.Text)
+            Click(form, "r", "q", "lb")
+            Assert.Equal("ريالً}", form.rtxtDest.Text)
             Click(form, "shift")
             Assert.Equal(Color.DarkSlateGray, form.shift.BackColor)
             For Each key In StartTests.Captions

@@ -137,11 +137,19 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub SendToWordPadLeavesTheEditorAsItWas()
+    Public Sub SendToWordPadSaysWhyItFailsAndTypesTheTextAsWrittenIntoAnOpenWindow()
         Using form = StartTests.Start()
-            form.rtxtDest.Text = "salam"
+            form.rtxtDest.Text = "(1+1)"
+            Dim seen = Answer("OK")
             form.MenuItem7.PerformClick()
-            Assert.Equal("salam", form.rtxtDest.Text)
+            Assert.Equal(1, seen.Count)
+            Assert.Equal("(1+1)", form.rtxtDest.Text)
+            ' The program's own window stands for an open WordPad, so the text is typed once more at the caret.
+            GetType(Form1).GetField("ProcID", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(form, Process.GetCurrentProcess().Id)
+            form.rtxtDest.Focus()
+            form.rtxtDest.Select(5, 0)
+            form.MenuItem7.PerformClick()
+            Assert.Equal("(1+1)(1+1)", form.rtxtDest.Text)
         End Using
     End Sub
 

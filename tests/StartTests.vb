@@ -31,6 +31,8 @@ Public Class StartTests
                          String.Join(" ", form.MenuItem8.MenuItems.Cast(Of MenuItem)().Select(Function(item) item.Text)))
             Assert.Equal({"Homa", "Nazli", "Titr"}, form.MenuItem15.MenuItems.Cast(Of MenuItem)().Select(Function(item) item.Text).Distinct().OrderBy(Function(name) name))
             Assert.NotEmpty(form.MenuItem17.MenuItems)
+            ' An installed family whose name starts with a small letter goes under its capital's letters.
+            Assert.Contains("mry_KacstQurn", form.MenuItem20.MenuItems.Cast(Of MenuItem)().Select(Function(item) item.Text))
         End Using
     End Sub
 End Class
