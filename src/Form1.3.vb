@@ -115,8 +115,6 @@ Partial Public Class Form1
                 ElseIf firstLetter = "Q" OrElse firstLetter = "R" OrElse firstLetter = "S" OrElse firstLetter = "T" Then
                     menuItemy = MenuItem21
 
-                ElseIf firstLetter = "U" OrElse firstLetter = "V" OrElse firstLetter = "W" OrElse firstLetter = "X" OrElse firstLetter = "Y" OrElse firstLetter = "Z" Then
-                    menuItemy = MenuItem22
                 Else
                     menuItemy = MenuItem22
                 End If

@@ -36,7 +36,7 @@ Partial Public Class Form1
                 If sState = True Then
                     ' The caption is wrapped in a SendKeys Shift group; for example, a caption "a"
                     ' becomes "+(a)", and a brace caption "{" is sent in braces, "+({{})".
-                    SendKeys.Send("+(" & If("+^%~(){}[]".IndexOf(sender.text) >= 0, "{" & sender.text & "}", sender.text) & ")")
+                    SendKeys.Send("+(" & literalkeys(sender.text) & ")")
                 Else
                     ' SendKeys parses the caption, so + ^ % ~ ( ) { } [ ] in a caption act as key
                     ' syntax and are not typed as literal characters.
@@ -147,6 +147,14 @@ Partial Public Class Form1
         rtxtDest.SelectionLength = rtxtDest.TextLength
     End Sub
 
+    ''' <summary>
+    ''' Puts a character that SendKeys reads as key syntax in braces, so that it is typed as it is.
+    ''' </summary>
+    Private Function literalkeys(ByVal keys As String) As String
+        If "+^%~(){}[]".IndexOf(keys) >= 0 Then Return "{" & keys & "}"
+        Return keys
+    End Function
+
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         Dim wordpadChar As Char()
         ' AppActivate brings WordPad to the front so that the SendKeys calls below reach it, one
@@ -158,7 +166,7 @@ Partial Public Class Form1
                 AppActivate(ProcID)
                 wordpadChar = CType(rtxtDest.Text, Char())
                 For Count As Integer = 0 To wordpadChar.Length - 1
-                    SendKeys.Send(If("+^%~(){}[]".IndexOf(wordpadChar(Count)) >= 0, "{" & wordpadChar(Count) & "}", wordpadChar(Count)))
+                    SendKeys.Send(literalkeys(wordpadChar(Count)))
                 Next Count
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -168,7 +176,7 @@ Partial Public Class Form1
                 AppActivate(ProcID)
                 wordpadChar = CType(rtxtDest.Text, Char())
                 For Count As Integer = 0 To wordpadChar.Length - 1
-                    SendKeys.Send(If("+^%~(){}[]".IndexOf(wordpadChar(Count)) >= 0, "{" & wordpadChar(Count) & "}", wordpadChar(Count)))
+                    SendKeys.Send(literalkeys(wordpadChar(Count)))
                 Next
             Catch ex As Exception
                 ' If the WordPad process is gone, AppActivate throws. The id is reset and WordPad
