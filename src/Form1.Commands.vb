@@ -4,7 +4,7 @@ Imports System.Windows.Forms.Clipboard
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub q_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+    Private Sub key_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
     comma.Click, period.Click, backspace.Click, m.Click, n.Click, _
     b.Click, v.Click, c.Click, x.Click, z.Click, l.Click, k.Click, j.Click, _
     h.Click, g.Click, f.Click, d.Click, s.Click, a.Click, quot.Click, _
@@ -62,7 +62,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub a_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+    Private Sub key_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
         comma.MouseEnter, period.MouseEnter, bs.MouseEnter, m.MouseEnter, n.MouseEnter, _
         b.MouseEnter, v.MouseEnter, c.MouseEnter, x.MouseEnter, z.MouseEnter, l.MouseEnter, k.MouseEnter, j.MouseEnter, _
         h.MouseEnter, g.MouseEnter, f.MouseEnter, d.MouseEnter, s.MouseEnter, a.MouseEnter, quot.MouseEnter, _
@@ -100,7 +100,7 @@ Partial Public Class Form1
         System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
     End Sub
 
-    Private Sub MenuItem2_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub MenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         rtxtDest.Copy()
     End Sub
 

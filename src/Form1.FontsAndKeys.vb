@@ -8,7 +8,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Fills the font and size menus once at load. Every entry shares MenuItem2_Click or
+    ''' Fills the font and size menus once at load. Every entry shares fontchange or
     ''' sizechange.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, _
@@ -70,7 +70,7 @@ Partial Public Class Form1
                 Dim menuItem1 As New MenuItem
 
                 menuItem1.Text = ff.Name.ToString
-                AddHandler menuItem1.Click, AddressOf MenuItem2_Click
+                AddHandler menuItem1.Click, AddressOf fontchange
                 MenuItem15.MenuItems.Add(menuItem1)
             End If
 
@@ -122,7 +122,7 @@ Partial Public Class Form1
                 Dim menuItem1 As New MenuItem
 
                 menuItem1.Text = ff.Name.ToString
-                AddHandler menuItem1.Click, AddressOf MenuItem2_Click
+                AddHandler menuItem1.Click, AddressOf fontchange
                 menuItemy.MenuItems.Add(menuItem1)
                 ' Counts only the installed families added to the menus.
                 num = num + 1
@@ -203,7 +203,7 @@ Partial Public Class Form1
         rtxtDest.SelectionFont = New Font(fontname, fontsize, fontstyle, GraphicsUnit.Point, &HB2)
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fontchange(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' This handler is shared by every font entry. The menu text is the family name, which
         ' changefont passes to the Font constructor.
         fontname = CType(sender, MenuItem).Text
@@ -311,7 +311,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtxtDest.KeyDown
+    Private Sub rtxtDest_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtxtDest.KeyDown
         ' Holding Shift repeats KeyDown, so this runs again on each repeat. changekeys sets labels
         ' rather than toggling them, so the repeats leave them unchanged.
         If (e.KeyCode = Keys.ShiftKey) Then
@@ -409,7 +409,7 @@ Partial Public Class Form1
         End Select
 
     End Sub
-    Private Sub TextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtxtDest.KeyUp
+    Private Sub rtxtDest_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtxtDest.KeyUp
         ' KeyUp sets DarkSlategray, so these handlers treat it as the released colour. Each key
         ' set white on KeyDown is reset here by the same Keys case.
         If (e.KeyCode = Keys.ShiftKey) Then
