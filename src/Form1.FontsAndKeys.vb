@@ -46,55 +46,46 @@ Partial Public Class Form1
         ' Initiate items of the "Fonts submenu"
         ' by scan all fonts on the system
 
-        Dim ff As FontFamily = New FontFamily("Arial")
+        Dim ff As FontFamily
 
-        Dim customFamilies As System.Drawing.FontFamily()
-        customFamilies = pfcCustomFonts.Families
+        For Each ff In pfcCustomFonts.Families
 
-        ' This reuses ff, so the Arial family created above is replaced on the first pass.
-        For Each ff In customFamilies
-
-            Dim ischk1 As Integer
+            Dim regularAndBold As Integer
             If ff.IsStyleAvailable(FontStyle.Regular) = True AndAlso ff.IsStyleAvailable(FontStyle.Bold) = True Then
-                'chk1
-                ischk1 = 1
+                regularAndBold = 1
             Else
-                ischk1 = 0
+                regularAndBold = 0
             End If
 
             ' Only families that offer all five styles are listed. That way any later choice from
             ' the style menu can be built into a Font for the chosen family without asking for a
             ' style the family lacks.
-            If ischk1 = 1 And ff.IsStyleAvailable(FontStyle.Underline) = True And ff.IsStyleAvailable(FontStyle.Strikeout) = True And ff.IsStyleAvailable(FontStyle.Italic) = True Then   ' bold, printbold, italic, underline 
+            If regularAndBold = 1 And ff.IsStyleAvailable(FontStyle.Underline) = True And ff.IsStyleAvailable(FontStyle.Strikeout) = True And ff.IsStyleAvailable(FontStyle.Italic) = True Then   ' bold, printbold, italic, underline 
 
-                Dim menuItem1 As New MenuItem
+                Dim familyItem As New MenuItem
 
-                menuItem1.Text = ff.Name.ToString
-                AddHandler menuItem1.Click, AddressOf fontchange
-                MenuItem15.MenuItems.Add(menuItem1)
+                familyItem.Text = ff.Name
+                AddHandler familyItem.Click, AddressOf fontchange
+                MenuItem15.MenuItems.Add(familyItem)
             End If
 
         Next
 
 
-        Dim installedFamilies As FontFamily()
-        Dim num As Integer
         Dim firstLetter As String
-        Dim menuItemy As MenuItem
-        installedFamilies = FontFamily.Families
+        Dim letterMenu As MenuItem
 
-        For Each ff In installedFamilies
-            Dim ischk1 As Integer
+        For Each ff In FontFamily.Families
+            Dim regularAndBold As Integer
             If ff.IsStyleAvailable(FontStyle.Regular) = True AndAlso ff.IsStyleAvailable(FontStyle.Bold) = True Then
-                'chk1
-                ischk1 = 1
+                regularAndBold = 1
             Else
-                ischk1 = 0
+                regularAndBold = 0
             End If
 
             ' This is the same five-style filter as for the bundled fonts, so the style menu works
             ' with any listed installed family.
-            If ischk1 = 1 And ff.IsStyleAvailable(FontStyle.Underline) = True And ff.IsStyleAvailable(FontStyle.Strikeout) = True And ff.IsStyleAvailable(FontStyle.Italic) = True Then   ' bold, printbold, italic, underline 
+            If regularAndBold = 1 And ff.IsStyleAvailable(FontStyle.Underline) = True And ff.IsStyleAvailable(FontStyle.Strikeout) = True And ff.IsStyleAvailable(FontStyle.Italic) = True Then   ' bold, printbold, italic, underline 
 
                 firstLetter = ff.Name.Substring(0, 1).ToUpper
 
@@ -102,30 +93,28 @@ Partial Public Class Form1
                 ' Families are split into submenus of four starting letters each, whatever their
                 ' case, and the last submenu takes U to Z and any other first character.
                 If firstLetter = "A" OrElse firstLetter = "B" OrElse firstLetter = "C" OrElse firstLetter = "D" Then
-                    menuItemy = MenuItem17
+                    letterMenu = MenuItem17
 
                 ElseIf firstLetter = "E" OrElse firstLetter = "F" OrElse firstLetter = "G" OrElse firstLetter = "H" Then
-                    menuItemy = MenuItem18
+                    letterMenu = MenuItem18
 
                 ElseIf firstLetter = "I" OrElse firstLetter = "J" OrElse firstLetter = "K" OrElse firstLetter = "L" Then
-                    menuItemy = MenuItem19
+                    letterMenu = MenuItem19
 
                 ElseIf firstLetter = "M" OrElse firstLetter = "N" OrElse firstLetter = "O" OrElse firstLetter = "P" Then
-                    menuItemy = MenuItem20
+                    letterMenu = MenuItem20
                 ElseIf firstLetter = "Q" OrElse firstLetter = "R" OrElse firstLetter = "S" OrElse firstLetter = "T" Then
-                    menuItemy = MenuItem21
+                    letterMenu = MenuItem21
 
                 Else
-                    menuItemy = MenuItem22
+                    letterMenu = MenuItem22
                 End If
 
-                Dim menuItem1 As New MenuItem
+                Dim familyItem As New MenuItem
 
-                menuItem1.Text = ff.Name.ToString
-                AddHandler menuItem1.Click, AddressOf fontchange
-                menuItemy.MenuItems.Add(menuItem1)
-                ' Counts only the installed families added to the menus.
-                num = num + 1
+                familyItem.Text = ff.Name
+                AddHandler familyItem.Click, AddressOf fontchange
+                letterMenu.MenuItems.Add(familyItem)
             End If
 
         Next
@@ -133,23 +122,20 @@ Partial Public Class Form1
         'font size
 
 
-        Dim n As Integer
-        ' This local n hides the n key button for the rest of Form1_Load, so the size loop below
-        ' changes only this counter and never the button.
-        n = 0
-        n = 8
+        Dim points As Integer
+        points = 8
         ' Each size steps up by about a tenth of itself, giving 8, 9, 11, 13, 15, 17, 19, 22, 25,
-        ' 28, 31, 35, 39, 44, 49, 55, 61, 68 and 75. For example at n = 20, Int(20 / 9.9) = 2
-        ' gives the entry 22, and the next pass starts from 23. After 75, n becomes 76 and the
+        ' 28, 31, 35, 39, 44, 49, 55, 61, 68 and 75. For example at points = 20, Int(20 / 9.9) = 2
+        ' gives the entry 22, and the next pass starts from 23. After 75, points becomes 76 and the
         ' loop ends.
         Do
-            n = n + Int(n / 9.9)
-            Dim menuItem1 As New MenuItem
-            menuItem1.Text = n
-            AddHandler menuItem1.Click, AddressOf sizechange
-            MenuItem8.MenuItems.Add(menuItem1)
-            n = n + 1
-        Loop While n <= 75
+            points = points + Int(points / 9.9)
+            Dim sizeItem As New MenuItem
+            sizeItem.Text = points
+            AddHandler sizeItem.Click, AddressOf sizechange
+            MenuItem8.MenuItems.Add(sizeItem)
+            points = points + 1
+        Loop While points <= 75
 
     End Sub
 
